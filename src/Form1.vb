@@ -141,6 +141,7 @@ Partial Public Class Form1
         lblAdTitle.Text = ""
         lblAdClickHere.Text = ""
         AdsFileImported = "https://www.calranix.example/vaadbait/webfiles/pirsomot.txt"
+        If Environ("ALARMCLOCK_ADS_FILE") <> "" Then AdsFileImported = Environ("ALARMCLOCK_ADS_FILE")
 
         If lstAdsInSoftware.Items.Count = 0 Then
             Call LoadAdsInSoftware()
