@@ -1,0 +1,91 @@
+Imports System.Globalization
+Imports System.Text.RegularExpressions
+
+Public Class ClockTests
+    <Fact>
+    Sub ShowsTheRunningTimeOfDay()
+        Dim clock = ShownClock()
+        Dim first = clock.Label1.Text
+        Dim shown = Date.ParseExact(first, "HH:mm:ss", CultureInfo.InvariantCulture)
+        Assert.True(Math.Abs((Date.Now.TimeOfDay - shown.TimeOfDay).TotalSeconds) < 3)
+        Pump(3, Function() clock.Label1.Text <> first)
+        Assert.NotEqual(first, clock.Label1.Text)
+        Assert.True(clock.Label1.Visible)
+        PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub ArmsTheAlarmForAWellFormedTime()
+        Dim clock = ShownClock()
+        clock.txtIn.Text = "06:30"
+        clock.Button1.PerformClick()
+        Assert.True(clock.Timer2.Enabled)
+        PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub RefusesAnHourOrMinuteOutOfRange()
+        Dim clock = ShownClock()
+        For Each typed In {"25:10", "07:75"}
+            Dim caption As String = Nothing
+            Dim closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                        If box Is Nothing Then Return
+                                        closer.Stop()
+                                        caption = box.Text
+                                        box.Close()
+                                    End Sub
+            closer.Start()
+            clock.txtIn.Text = typed
+            clock.Button1.PerformClick()
+            closer.Stop()
+
+            Assert.Equal("שגיאת שעה", caption)
+            Assert.False(clock.Timer2.Enabled)
+        Next
+        PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub RingsAnAlarmArmedForTheCurrentMinute()
+        Dim clock = ShownClock()
+        Pump(3, Function() Mid(clock.Label1.Text, 7, 2) < "58")
+        clock.txtIn.Text = Mid(clock.Label1.Text, 1, 5)
+        clock.Button1.PerformClick()
+        Pump(3, Function() clock.Button2.Visible)
+
+        Assert.True(clock.Button2.Visible)
+        Assert.False(clock.Button1.Visible)
+        PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub LoadsTheAdsFileAndShowsOneOfItsAds()
+        Dim clock = ShownClock()
+        Dim lines = Ads()
+        Assert.Equal({"None"}.Concat(lines), clock.lstAdsInSoftware.Items.Cast(Of String)())
+
+        clock.HatzegAds()
+        Dim title = Array.IndexOf(lines, clock.lblAdTitle.Text)
+        Assert.True(title >= 0 AndAlso title Mod 3 = 0)
+        Assert.Equal(lines(title + 2), clock.picAd.ImageLocation)
+        Assert.NotNull(clock.picAd.Image)
+        PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub StopsTheClockWhenTheAdServerDoesNotAnswer()
+        Dim address = Environ("ALARMCLOCK_ADS_FILE")
+        Environment.SetEnvironmentVariable("ALARMCLOCK_ADS_FILE", "http://127.0.0.1:9/pirsomot.txt")
+        Try
+            Dim clock As New Form1
+            clock.Show()
+            Assert.False(clock.Timer1.Enabled)
+            Assert.False(clock.Label1.Visible)
+            PutAway(clock)
+        Finally
+            Environment.SetEnvironmentVariable("ALARMCLOCK_ADS_FILE", address)
+        End Try
+    End Sub
+End Class
