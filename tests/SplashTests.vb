@@ -9,7 +9,7 @@ Public Class SplashTests
         Assert.Equal("שם מוצר : שעון מעורר", splash.Pname.Text)
         Assert.Equal("גרסה : 24.05", splash.V.Text)
         Assert.EndsWith("אנא המתן ...", splash.Copy.Text)
-        Dim clock = Application.OpenForms.OfType(Of Form1)().Single(Function(f) f.Visible)
-        PutAway(clock)
+        Assert.True(Alarm_Clock.My.MyProject.Forms.Form1.Visible)
+        PutAway(Alarm_Clock.My.MyProject.Forms.Form1)
     End Sub
 End Class
