@@ -20,9 +20,9 @@ Partial Public Class Form1
 
 #Region "שעון"
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Label1.Text = TimeOfDay
-        ' Characters 7 and 8 are the seconds only if the time text has the form HH:mm:ss. With
-        ' these values, ads change on quarter-minute marks.
+        Label1.Text = TimeOfDay.ToString("HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        ' The time text has the form HH:mm:ss in every culture, so characters 7 and 8 are the
+        ' seconds. With these values, ads change on quarter-minute marks.
         If Mid(Label1.Text, 7, 2) = "00" Or Mid(Label1.Text, 7, 2) = "15" Or Mid(Label1.Text, 7, 2) = "30" Or Mid(Label1.Text, 7, 2) = "45" Then
             HatzegAds()
         End If
@@ -34,9 +34,9 @@ Partial Public Class Form1
 
         lblAdClickHere.Visible = True
         Try
-            ' The ad is read at offsets +1, +2 and +3 from AdsMone. If the file's line count is
-            ' not a multiple of 3, or the last slot is chosen, an index runs past the end and the
-            ' fixed sample ad below is shown.
+            ' The ad is read at offsets +1, +2 and +3 from AdsMone. If the file holds no ad, or
+            ' its line count is not a multiple of 3, an index can run past the end and the fixed
+            ' sample ad below is shown.
             AdTitle = (lstAdsInSoftware.Items(AdsMone + 1)).ToString
             AdUrl = (lstAdsInSoftware.Items(AdsMone + 2)).ToString
             AdPic = (lstAdsInSoftware.Items(AdsMone + 3)).ToString
@@ -59,7 +59,7 @@ Partial Public Class Form1
     Private Sub ChoosePirsometRandomalit()
         Randomize()
         'לוקח מספר רנדומלי מבין כל הפרסומות שיש
-        AdsMone = Ran.Next(1, lstAdsInSoftware.Items.Count)
+        AdsMone = Ran.Next(0, lstAdsInSoftware.Items.Count - 1)
         'מחלק את המספר שקיבל ל-3 כי 3 שדות יש בכל פרסומת
         AdsMone = Int(AdsMone / 3)
         'במידה והמספר הרנדומלי שקיבל הוא לא מתחלק ב-3 הכפלתי אותו ב-3 כדי להגיע לאיפה שהפרסומת מתחילה

@@ -15,6 +15,19 @@ Public Class ClockTests
     End Sub
 
     <Fact>
+    Sub ShowsHoursMinutesAndSecondsUnderATwelveHourCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Try
+            Dim clock = ShownClock()
+            Assert.Matches("^\d\d:\d\d:\d\d$", clock.Label1.Text)
+            PutAway(clock)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Sub ArmsTheAlarmForAWellFormedTime()
         Dim clock = ShownClock()
         clock.txtIn.Text = "06:30"
@@ -72,6 +85,29 @@ Public Class ClockTests
         Assert.Equal(lines(title + 2), clock.picAd.ImageLocation)
         Assert.NotNull(clock.picAd.Image)
         PutAway(clock)
+    End Sub
+
+    <Fact>
+    Sub DrawsEveryAdOfAWellFormedFileAndNeverTheSample()
+        Dim clock = ShownClock()
+        PutAway(clock)
+        Dim shown As New HashSet(Of String)
+        For draw = 1 To 150
+            clock.HatzegAds()
+            shown.Add(clock.lblAdTitle.Text)
+        Next
+        Dim lines = Ads()
+        Assert.Equal({lines(0), lines(3), lines(6)}.OrderBy(Function(t) t), shown.OrderBy(Function(t) t))
+    End Sub
+
+    <Fact>
+    Sub ShowsTheSampleAdWhenTheFileHoldsNoAd()
+        Dim clock = ShownClock()
+        PutAway(clock)
+        clock.lstAdsInSoftware.Items.Clear()
+        clock.lstAdsInSoftware.Items.Add("None")
+        clock.HatzegAds()
+        Assert.Equal("אתר לדוגמה - אתר שיש בו הכל", clock.lblAdTitle.Text)
     End Sub
 
     <Fact>
