@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Text.RegularExpressions
 
 Public Class ClockTests
     <Fact>
