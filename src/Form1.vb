@@ -164,9 +164,8 @@ Partial Public Class Form1
             End Using
 
         Catch ex As Exception
-            ' If the download fails, the clock display and the ad rotation both stop.
-            Timer1.Enabled = False
-            Label1.Visible = False
+            ' If the download fails, the list holds only the placeholder: the clock keeps running
+            ' for the alarm, and HatzegAds shows its sample ad.
 
 
         End Try

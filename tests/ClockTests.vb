@@ -62,7 +62,7 @@ Public Class ClockTests
     <Fact>
     Sub RingsAnAlarmArmedForTheCurrentMinute()
         Dim clock = ShownClock()
-        Pump(3, Function() Mid(clock.Label1.Text, 7, 2) < "58")
+        Pump(20, Function() Mid(clock.Label1.Text, 7, 2) < "58")
         clock.txtIn.Text = Mid(clock.Label1.Text, 1, 5)
         clock.Button1.PerformClick()
         Pump(3, Function() clock.Button2.Visible)
@@ -110,14 +110,18 @@ Public Class ClockTests
     End Sub
 
     <Fact>
-    Sub StopsTheClockWhenTheAdServerDoesNotAnswer()
+    Sub KeepsTheClockAndRingsWhenTheAdServerDoesNotAnswer()
         Dim address = Environ("ALARMCLOCK_ADS_FILE")
         Environment.SetEnvironmentVariable("ALARMCLOCK_ADS_FILE", "http://127.0.0.1:9/pirsomot.txt")
         Try
-            Dim clock As New Form1
-            clock.Show()
-            Assert.False(clock.Timer1.Enabled)
-            Assert.False(clock.Label1.Visible)
+            Dim clock = ShownClock()
+            Assert.Equal({"None"}, clock.lstAdsInSoftware.Items.Cast(Of String)())
+            Assert.True(clock.Label1.Visible)
+            Pump(20, Function() Mid(clock.Label1.Text, 7, 2) < "50")
+            clock.txtIn.Text = Mid(clock.Label1.Text, 1, 5)
+            clock.Button1.PerformClick()
+            Pump(10, Function() clock.Button2.Visible)
+            Assert.True(clock.Button2.Visible)
             PutAway(clock)
         Finally
             Environment.SetEnvironmentVariable("ALARMCLOCK_ADS_FILE", address)
