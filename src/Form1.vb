@@ -79,8 +79,8 @@ Partial Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The two-digit hour and the minutes after the colon are compared as strings. This works
-        ' only because the "00:00" mask fixes their width.
-        If Mid(txtIn.Text, 1, 2) < "00" Or Mid(txtIn.Text, 1, 2) > "23" Or Mid(txtIn.Text, 4) < "00" Or Mid(txtIn.Text, 4) > "59" Then
+        ' only because the "00:00" mask, once completed, fixes their width.
+        If Mid(txtIn.Text, 1, 2) < "00" Or Mid(txtIn.Text, 1, 2) > "23" Or Mid(txtIn.Text, 4) < "00" Or Mid(txtIn.Text, 4) > "59" Or Not txtIn.MaskCompleted Then
             MsgBox("השעה לא הוקלדה כראוי, נא בדוק שוב", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.MsgBoxRight, "שגיאת שעה")
             txtIn.Focus()
 

@@ -36,9 +36,9 @@ Public Class ClockTests
     End Sub
 
     <Fact>
-    Sub RefusesAnHourOrMinuteOutOfRange()
+    Sub RefusesAnHourOrMinuteOutOfRangeOrIncomplete()
         Dim clock = ShownClock()
-        For Each typed In {"25:10", "07:75"}
+        For Each typed In {"25:10", "07:75", "07:3"}
             Dim caption As String = Nothing
             Dim closer As New Timer With {.Interval = 100}
             AddHandler closer.Tick, Sub()
