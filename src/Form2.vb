@@ -9,7 +9,7 @@ Public Class Form2
     ''' Frame counter for Timer1. It starts at 0, which matches no case, so the first tick only
     ''' advances it.
     ''' </summary>
-    Dim Selectd As Integer
+    Dim Frame As Integer
     Dim Big As Long
     Private Const AW_BLEND As Integer = &H80000
 
@@ -29,7 +29,7 @@ Public Class Form2
     ''' which must stay below the 25 s switch in Timer2 or the typing is cut off.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Select Case Selectd
+        Select Case Frame
             Case 1
                 AboutMe.Text = "מ_"
             Case 2
@@ -197,7 +197,7 @@ Public Class Form2
                 Timer1.Enabled = False
         End Select
         ' Runs after every tick, matched or not; only disabling Timer1 above ends the sequence.
-        Selectd += 1
+        Frame += 1
 
 
     End Sub
