@@ -20,7 +20,6 @@ Public Class Form2
     ''' Combined with AW_BLEND, this flag makes AnimateWindow fade the window out rather than in.
     ''' </summary>
     Dim winHide As Integer = &H10000
-    Dim winBlend As Integer = AW_BLEND
     Dim Seconds As Integer
 
 
@@ -214,7 +213,7 @@ Public Class Form2
         If Seconds = 25 Then
             ' Fades the window out over 3500 ms; Hide follows so the form's Visible state matches
             ' the hidden window.
-            AnimateWindow(Me.Handle.ToInt32(), 3500, winHide Or winBlend)
+            AnimateWindow(Me.Handle.ToInt32(), 3500, winHide Or AW_BLEND)
             Me.Hide()
             Form1.Show()
             Timer2.Enabled = False
