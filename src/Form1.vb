@@ -37,9 +37,9 @@ Partial Public Class Form1
             ' The ad is read at offsets +1, +2 and +3 from AdsMone. If the file holds no ad, or
             ' its line count is not a multiple of 3, an index can run past the end and the fixed
             ' sample ad below is shown.
-            AdTitle = (lstAdsInSoftware.Items(AdsMone + 1)).ToString
-            AdUrl = (lstAdsInSoftware.Items(AdsMone + 2)).ToString
-            AdPic = (lstAdsInSoftware.Items(AdsMone + 3)).ToString
+            AdTitle = lstAdsInSoftware.Items(AdsMone + 1).ToString
+            AdUrl = lstAdsInSoftware.Items(AdsMone + 2).ToString
+            AdPic = lstAdsInSoftware.Items(AdsMone + 3).ToString
         Catch ex As Exception
             AdTitle = "אתר לדוגמה - אתר שיש בו הכל"
             AdUrl = "https://calranix.example/"
@@ -105,7 +105,6 @@ Partial Public Class Form1
         msg &= "https://calranix.example/alarmclock/" & vbCrLf
         msg &= "info@calranix.example" & vbCrLf
 
-        msg = msg & ""
         MsgBox(msg, MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "יציאה")
         End
     End Sub
