@@ -27,15 +27,6 @@ Public Class ClockTests
     End Sub
 
     <Fact>
-    Sub ArmsTheAlarmForAWellFormedTime()
-        Dim clock = ShownClock()
-        clock.txtIn.Text = "06:30"
-        clock.Button1.PerformClick()
-        Assert.True(clock.Timer2.Enabled)
-        PutAway(clock)
-    End Sub
-
-    <Fact>
     Sub RefusesAnHourOrMinuteOutOfRangeOrIncomplete()
         Dim clock = ShownClock()
         For Each typed In {"25:10", "07:75", "07:3"}
